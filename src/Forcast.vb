@@ -1,0 +1,23 @@
+Imports System.Drawing.Text.TextRenderingHint
+Public Class Forcast
+    Dim LocalDir = My.Computer.FileSystem.SpecialDirectories.CurrentUserApplicationData
+    Dim f As New Font(FontFamily.GenericSansSerif, 8, _
+    FontStyle.Regular, GraphicsUnit.Point)
+    Dim fcast As String
+
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Errors are skipped, so a failed download leaves any earlier saved forecast to be shown.
+        On Error Resume Next
+        ' Lowercases the whole URL, overwrites the saved copy, and waits at most 100000 ms.
+        My.Computer.Network.DownloadFile(LCase("http://weather.noaa.gov/pub/data/forecasts/zone/" & My.Settings.State & "/" & My.Settings.State & "z" & My.Settings.ZoneNum & ".txt"), LocalDir & "\alerts\forcast.TXT", "", "", False, 100000, True)
+        fcast = My.Computer.FileSystem.ReadAllText(LocalDir & "\alerts\forcast.TXT")
+        ' Uses the same font Paint draws with, so the text fits.
+        Width = TextRenderer.MeasureText(fcast, f).Width + 10
+        Height = TextRenderer.MeasureText(fcast, f).Height
+    End Sub
+
+    Private Sub Form1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
+        On Error Resume Next
+        e.Graphics.DrawString(fcast, f, Brushes.Black, 0, 0)
+    End Sub
+End Class
