@@ -9,7 +9,7 @@ Public Class Forcast
         ' Errors are skipped, so a failed download leaves any earlier saved forecast to be shown.
         On Error Resume Next
         ' Lowercases the whole URL, overwrites the saved copy, and waits at most 100000 ms.
-        My.Computer.Network.DownloadFile(LCase("http://weather.noaa.gov/pub/data/forecasts/zone/" & My.Settings.State & "/" & My.Settings.State & "z" & My.Settings.ZoneNum & ".txt"), LocalDir & "\alerts\forcast.TXT", "", "", False, 100000, True)
+        My.Computer.Network.DownloadFile(LCase(My.Settings.ForecastURL & My.Settings.State & "/" & My.Settings.State & "z" & My.Settings.ZoneNum & ".txt"), LocalDir & "\alerts\forcast.TXT", "", "", False, 100000, True)
         fcast = My.Computer.FileSystem.ReadAllText(LocalDir & "\alerts\forcast.TXT")
         ' Uses the same font Paint draws with, so the text fits.
         Width = TextRenderer.MeasureText(fcast, f).Width + 10

@@ -2257,3 +2257,137 @@ Public Class LocationsDataSet
         End Property
     End Class
 End Class
+
+Namespace LocationsDataSetTableAdapters
+    
+    '''<summary>
+    '''Connection, Fill and Update shared by the table adapters of the Locations database (SQLite).
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Partial Public MustInherit Class LocationsTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private _adapter As Global.Mono.Data.Sqlite.SqliteDataAdapter
+        
+        Private _clearBeforeFill As Boolean = true
+        
+        Protected MustOverride ReadOnly Property SelectCommandText() As String
+        
+        Protected ReadOnly Property Adapter() As Global.Mono.Data.Sqlite.SqliteDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Dim connection As New Global.Mono.Data.Sqlite.SqliteConnection(Global.StormWarn.My.MySettings.Default.LocationsConnectionString)
+                    Me._adapter = New Global.Mono.Data.Sqlite.SqliteDataAdapter(Me.SelectCommandText, connection)
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+        
+        Protected Function FillTable(ByVal dataTable As Global.System.Data.DataTable) As Integer
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Return Me.Adapter.Fill(dataTable)
+        End Function
+        
+        '''<summary>
+        '''Writes the changed rows with updateText, whose parameters are named @ and a column of the table.
+        '''</summary>
+        Protected Function UpdateTable(ByVal dataTable As Global.System.Data.DataTable, ByVal updateText As String, ByVal ParamArray columns() As String) As Integer
+            If (Me.Adapter.UpdateCommand Is Nothing) Then
+                Me.Adapter.UpdateCommand = New Global.Mono.Data.Sqlite.SqliteCommand(updateText, Me.Adapter.SelectCommand.Connection)
+                For Each column As String In columns
+                    Me.Adapter.UpdateCommand.Parameters.Add(New Global.Mono.Data.Sqlite.SqliteParameter("@" & column) With {.SourceColumn = column})
+                Next
+            End If
+            Return Me.Adapter.Update(dataTable)
+        End Function
+    End Class
+    
+    Partial Public Class StatesTableAdapter
+        Inherits LocationsTableAdapter
+        
+        Protected Overrides ReadOnly Property SelectCommandText() As String
+            Get
+                Return "SELECT State, FIPS FROM States ORDER BY State"
+            End Get
+        End Property
+        
+        Public Overridable Function Fill(ByVal dataTable As LocationsDataSet.StatesDataTable) As Integer
+            Return Me.FillTable(dataTable)
+        End Function
+    End Class
+    
+    Partial Public Class CountiesTableAdapter
+        Inherits LocationsTableAdapter
+        
+        Protected Overrides ReadOnly Property SelectCommandText() As String
+            Get
+                Return "SELECT ID, State, County, CountyNum, Warn FROM Counties ORDER BY State, County"
+            End Get
+        End Property
+        
+        Public Overridable Function Fill(ByVal dataTable As LocationsDataSet.CountiesDataTable) As Integer
+            Return Me.FillTable(dataTable)
+        End Function
+        
+        Public Overridable Function Update(ByVal dataTable As LocationsDataSet.CountiesDataTable) As Integer
+            Return Me.UpdateTable(dataTable, "UPDATE Counties SET State = @State, County = @County, CountyNum = @CountyNum, Warn = @Warn WHERE ID = @ID", "State", "County", "CountyNum", "Warn", "ID")
+        End Function
+    End Class
+    
+    Partial Public Class ZonesTableAdapter
+        Inherits LocationsTableAdapter
+        
+        Protected Overrides ReadOnly Property SelectCommandText() As String
+            Get
+                Return "SELECT ID, State, Zone, ZoneNum FROM Zones ORDER BY State, Zone"
+            End Get
+        End Property
+        
+        Public Overridable Function Fill(ByVal dataTable As LocationsDataSet.ZonesDataTable) As Integer
+            Return Me.FillTable(dataTable)
+        End Function
+    End Class
+    
+    Partial Public Class AlertEventsTableAdapter
+        Inherits LocationsTableAdapter
+        
+        Protected Overrides ReadOnly Property SelectCommandText() As String
+            Get
+                Return "SELECT Event, DisplayAlert, ID FROM AlertEvents ORDER BY Event"
+            End Get
+        End Property
+        
+        Public Overridable Function Fill(ByVal dataTable As LocationsDataSet.AlertEventsDataTable) As Integer
+            Return Me.FillTable(dataTable)
+        End Function
+        
+        Public Overridable Function Update(ByVal dataTable As LocationsDataSet.AlertEventsDataTable) As Integer
+            Return Me.UpdateTable(dataTable, "UPDATE AlertEvents SET Event = @Event, DisplayAlert = @DisplayAlert WHERE ID = @ID", "Event", "DisplayAlert", "ID")
+        End Function
+    End Class
+    
+    Partial Public Class WarningAreasTableAdapter
+        Inherits LocationsTableAdapter
+        
+        Protected Overrides ReadOnly Property SelectCommandText() As String
+            Get
+                Return "SELECT FIPS, CountyNum, Warn, State, County FROM WarningAreas"
+            End Get
+        End Property
+        
+        Public Overridable Function Fill(ByVal dataTable As LocationsDataSet.WarningAreasDataTable) As Integer
+            Return Me.FillTable(dataTable)
+        End Function
+    End Class
+End Namespace

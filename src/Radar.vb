@@ -75,29 +75,29 @@ Public Class Radar
 
         [short] = Microsoft.VisualBasic.Strings.Right(My.Settings.RadarLoc, 3)
 
-        client.DownloadFile("http://www.srh.noaa.gov/ridge/Overlays/Topo/Short/" & Microsoft.VisualBasic.Strings.Right(My.Settings.RadarLoc, 3) & "_Topo_Short.jpg", LocalDir & "\radar\Topo_Short.jpg")
+        client.DownloadFile(My.Settings.RadarURL & "Overlays/Topo/Short/" & Microsoft.VisualBasic.Strings.Right(My.Settings.RadarLoc, 3) & "_Topo_Short.jpg", LocalDir & "\radar\Topo_Short.jpg")
         PleaseWait.ProgressBar1.Value = 1
 
-        client.DownloadFile("http://www.srh.noaa.gov/ridge/Overlays/County/Short/" & Microsoft.VisualBasic.Strings.Right(My.Settings.RadarLoc, 3) & "_County_Short.gif", LocalDir & "\radar\County_Short.gif")
+        client.DownloadFile(My.Settings.RadarURL & "Overlays/County/Short/" & Microsoft.VisualBasic.Strings.Right(My.Settings.RadarLoc, 3) & "_County_Short.gif", LocalDir & "\radar\County_Short.gif")
         PleaseWait.ProgressBar1.Value = 2
 
-        client.DownloadFile("http://www.srh.noaa.gov/ridge/Overlays/Highways/Short/" & Microsoft.VisualBasic.Strings.Right(My.Settings.RadarLoc, 3) & "_Highways_Short.gif", LocalDir & "\radar\Highways_Short.gif")
+        client.DownloadFile(My.Settings.RadarURL & "Overlays/Highways/Short/" & Microsoft.VisualBasic.Strings.Right(My.Settings.RadarLoc, 3) & "_Highways_Short.gif", LocalDir & "\radar\Highways_Short.gif")
         PleaseWait.ProgressBar1.Value = 3
 
-        client.DownloadFile("http://www.srh.noaa.gov/ridge/Overlays/Cities/Short/" & Microsoft.VisualBasic.Strings.Right(My.Settings.RadarLoc, 3) & "_City_Short.gif", LocalDir & "\radar\City_Short.gif")
+        client.DownloadFile(My.Settings.RadarURL & "Overlays/Cities/Short/" & Microsoft.VisualBasic.Strings.Right(My.Settings.RadarLoc, 3) & "_City_Short.gif", LocalDir & "\radar\City_Short.gif")
         PleaseWait.ProgressBar1.Value = 4
 
-        client.DownloadFile("http://www.srh.noaa.gov/ridge/RadarImg/NCR/" & Microsoft.VisualBasic.Strings.Right(My.Settings.RadarLoc, 3) & "_NCR_0.gif", LocalDir & "\radar\NCR_0.gif")
+        client.DownloadFile(My.Settings.RadarURL & "RadarImg/NCR/" & Microsoft.VisualBasic.Strings.Right(My.Settings.RadarLoc, 3) & "_NCR_0.gif", LocalDir & "\radar\NCR_0.gif")
         PleaseWait.ProgressBar1.Value = 5
 
-        client.DownloadFile("http://www.srh.noaa.gov/ridge/Warnings/Short/" & Microsoft.VisualBasic.Strings.Right(My.Settings.RadarLoc, 3) & "_Warnings_0.gif", LocalDir & "\radar\Warnings_0.gif")
+        client.DownloadFile(My.Settings.RadarURL & "Warnings/Short/" & Microsoft.VisualBasic.Strings.Right(My.Settings.RadarLoc, 3) & "_Warnings_0.gif", LocalDir & "\radar\Warnings_0.gif")
         PleaseWait.ProgressBar1.Value = 6
 
-        client.DownloadFile("http://www.srh.noaa.gov/ridge/Legend/NCR/" & Microsoft.VisualBasic.Strings.Right(My.Settings.RadarLoc, 3) & "_NCR_Legend_0.gif", LocalDir & "\radar\NCR_Legend_0.gif")
+        client.DownloadFile(My.Settings.RadarURL & "Legend/NCR/" & Microsoft.VisualBasic.Strings.Right(My.Settings.RadarLoc, 3) & "_NCR_Legend_0.gif", LocalDir & "\radar\NCR_Legend_0.gif")
         PleaseWait.ProgressBar1.Value = 7
         ' Element 0 holds the page text before the first link, so each later element starts with
         ' one listed file.
-        files = Split(client.DownloadString("http://www.srh.noaa.gov/ridge/RadarImg/NCR/" & Microsoft.VisualBasic.Strings.Right(My.Settings.RadarLoc, 3) & "/"), "<LI><A HREF=")
+        files = Split(client.DownloadString(My.Settings.RadarURL & "RadarImg/NCR/" & Microsoft.VisualBasic.Strings.Right(My.Settings.RadarLoc, 3) & "/"), "<LI><A HREF=")
 
         PleaseWait.ProgressBar1.Value = 8
 
@@ -107,12 +107,12 @@ Public Class Radar
             ' Drops the first character after HREF= and keeps the next 25 characters as the file
             ' name. Its first 18 characters also name the matching warnings and legend images.
             files(x) = Mid(files(x), 2, 25)
-            client.DownloadFile("http://www.srh.noaa.gov/ridge/RadarImg/NCR/" & Microsoft.VisualBasic.Strings.Right(My.Settings.RadarLoc, 3) & "/" & files(x), LocalDir & "\radar\loop\radar" & x & ".gif")
+            client.DownloadFile(My.Settings.RadarURL & "RadarImg/NCR/" & Microsoft.VisualBasic.Strings.Right(My.Settings.RadarLoc, 3) & "/" & files(x), LocalDir & "\radar\loop\radar" & x & ".gif")
             ' Progress runs 8 fixed steps plus 3 per frame, so 8 + 13 × 3 = 47.
             PleaseWait.ProgressBar1.Value = PleaseWait.ProgressBar1.Value + 1
-            client.DownloadFile("http://www.srh.noaa.gov/ridge/Warnings/Short/" & Microsoft.VisualBasic.Strings.Right(My.Settings.RadarLoc, 3) & "/" & Microsoft.VisualBasic.Strings.Left(files(x), 18) & "Short_Warnings.gif", LocalDir & "\radar\loop\Warnings" & x & ".gif")
+            client.DownloadFile(My.Settings.RadarURL & "Warnings/Short/" & Microsoft.VisualBasic.Strings.Right(My.Settings.RadarLoc, 3) & "/" & Microsoft.VisualBasic.Strings.Left(files(x), 18) & "Short_Warnings.gif", LocalDir & "\radar\loop\Warnings" & x & ".gif")
             PleaseWait.ProgressBar1.Value = PleaseWait.ProgressBar1.Value + 1
-            client.DownloadFile("http://www.srh.noaa.gov/ridge/Legend/NCR/" & Microsoft.VisualBasic.Strings.Right(My.Settings.RadarLoc, 3) & "/" & Microsoft.VisualBasic.Strings.Left(files(x), 18) & "NCR_Legend.gif", LocalDir & "\radar\loop\Legend" & x & ".gif")
+            client.DownloadFile(My.Settings.RadarURL & "Legend/NCR/" & Microsoft.VisualBasic.Strings.Right(My.Settings.RadarLoc, 3) & "/" & Microsoft.VisualBasic.Strings.Left(files(x), 18) & "NCR_Legend.gif", LocalDir & "\radar\loop\Legend" & x & ".gif")
             PleaseWait.ProgressBar1.Value = PleaseWait.ProgressBar1.Value + 1
         Next
         ' Leaves x on the first downloaded frame, since the loop above used x as its counter.

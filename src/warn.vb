@@ -120,7 +120,7 @@ If dataSet1.IsInitialized Then
 End If
 ' Adds TLS 1.2 without dropping protocols already enabled.
 System.Net.ServicePointManager.SecurityProtocol = System.Net.ServicePointManager.SecurityProtocol Or System.Net.SecurityProtocolType.Tls12
-dataSet1.ReadXml("https://www.weather.gov/alerts/" & My.Settings.State & ".cap")
+dataSet1.ReadXml(My.Settings.AlertsURL & My.Settings.State & ".cap")
 End Sub
 Sub CheckForActiveAlerts()
 Dim area As System.Data.DataRow
