@@ -39,7 +39,8 @@ scrollpos1 = Me.Width
 scrollpos2 = Me.Width
 Me.Visible = False
 LocalDir = My.Computer.FileSystem.SpecialDirectories.CurrentUserApplicationData
-getWarnings()
+' Checks once the form is shown, since hiding it during Load does not keep it hidden.
+BeginInvoke(New MethodInvoker(AddressOf getWarnings))
 
 End Sub
 Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick

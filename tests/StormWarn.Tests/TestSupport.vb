@@ -1,0 +1,54 @@
+' Helpers shared by the tests: a fresh database and settings for each test, CAP files, private calls.
+Imports System.Reflection
+
+Public Module TestSupport
+
+    ' Resets My.Settings, gives the test its own copy of the Locations database and returns its folder.
+    ' The alarm and speech are off unless a test turns them on.
+    Public Function Fresh() As String
+        Dim dir As String = Path.Combine(Path.GetTempPath(), "stormwarn-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(dir)
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Locations.db"), Path.Combine(dir, "Locations.db"))
+        AppDomain.CurrentDomain.SetData("DataDirectory", dir)
+        StormWarn.My.MySettings.Default.Reset()
+        StormWarn.My.MySettings.Default.Sound_Alarm = False
+        StormWarn.My.MySettings.Default.SpeakWarnings = False
+        StormWarn.My.MySettings.Default("AlertsURL") = dir & "/"
+        Return dir
+    End Function
+
+    ' One CAP alert for the given county geocode (state FIPS and county number).
+    Public Function CapAlert(ByVal eventName As String, ByVal expires As Date, ByVal description As String, ByVal geocode As String) As String
+        Return "<alert><info><event>" & eventName & "</event><expires>" & expires.ToString("yyyy-MM-ddTHH:mm:sszzz") &
+            "</expires><description>" & description & "</description><area><areaDesc>County</areaDesc><geocode>" & geocode &
+            "</geocode></area></info></alert>"
+    End Function
+
+    ' Writes <State>.cap into dir, the folder AlertsURL points at.
+    Public Sub WriteCap(ByVal dir As String, ByVal ParamArray alerts() As String)
+        File.WriteAllText(Path.Combine(dir, StormWarn.My.MySettings.Default.State & ".cap"), "<alerts>" & String.Join("", alerts) & "</alerts>")
+    End Sub
+
+    ' Runs the message loop for ms milliseconds, as the program's own loop would.
+    Public Sub Pump(ByVal ms As Integer)
+        Dim context As New ApplicationContext()
+        Dim stopper As New Timer With {.Interval = ms}
+        AddHandler stopper.Tick, Sub()
+                                     stopper.Stop()
+                                     context.ExitThread()
+                                 End Sub
+        stopper.Start()
+        Application.Run(context)
+    End Sub
+
+    Public Function CallPrivate(ByVal target As Object, ByVal name As String, ByVal ParamArray args() As Object) As Object
+        Return target.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(target, args)
+    End Function
+
+    Public Function Database(ByVal dir As String, ByVal sql As String) As Object
+        Using connection As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Path.Combine(dir, "Locations.db"))
+            connection.Open()
+            Return New Mono.Data.Sqlite.SqliteCommand(sql, connection).ExecuteScalar()
+        End Using
+    End Function
+End Module
