@@ -8,9 +8,11 @@ Public Class Forcast
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Errors are skipped, so a failed download leaves any earlier saved forecast to be shown.
         On Error Resume Next
+        ' The download does not make the folder under Mono.
+        My.Computer.FileSystem.CreateDirectory(LocalDir & "/alerts")
         ' Lowercases the whole URL, overwrites the saved copy, and waits at most 100000 ms.
-        My.Computer.Network.DownloadFile(LCase(My.Settings.ForecastURL & My.Settings.State & "/" & My.Settings.State & "z" & My.Settings.ZoneNum & ".txt"), LocalDir & "\alerts\forcast.TXT", "", "", False, 100000, True)
-        fcast = My.Computer.FileSystem.ReadAllText(LocalDir & "\alerts\forcast.TXT")
+        My.Computer.Network.DownloadFile(LCase(My.Settings.ForecastURL & My.Settings.State & "/" & My.Settings.State & "z" & My.Settings.ZoneNum & ".txt"), LocalDir & "/alerts/forcast.TXT", "", "", False, 100000, True)
+        fcast = My.Computer.FileSystem.ReadAllText(LocalDir & "/alerts/forcast.TXT")
         ' Uses the same font Paint draws with, so the text fits.
         Width = TextRenderer.MeasureText(fcast, f).Width + 10
         Height = TextRenderer.MeasureText(fcast, f).Height

@@ -8,7 +8,7 @@ Public Class Radar
         PleaseWait.Show()
         DownloadImages()
         PleaseWait.Close()
-        Dim img As Image = Image.FromFile(LocalDir & "\radar\Topo_Short.jpg", True)
+        Dim img As Image = Image.FromFile(LocalDir & "/radar/Topo_Short.jpg", True)
 
         BackgroundImage = img
         BackgroundImageLayout = ImageLayout.Stretch
@@ -24,7 +24,7 @@ Public Class Radar
         ' Wrapping to UBound-12 keeps playback inside the 13 frame numbers that DownloadImages
         ' saved.
         If x > UBound(files) Then x = UBound(files) - 12
-        Panel1.BackgroundImage = Image.FromFile(LocalDir & "\radar\loop\radar" & x & ".gif", True)
+        Panel1.BackgroundImage = Image.FromFile(LocalDir & "/radar/loop/radar" & x & ".gif", True)
     End Sub
 
     Private Sub PictureBox1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseMove
@@ -41,20 +41,20 @@ Public Class Radar
     Private Sub PictureBox1_Paint1(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBox1.Paint
 
         On Error Resume Next
-        Dim img As Image = Image.FromFile(LocalDir & "\radar\county_short.gif", True)
+        Dim img As Image = Image.FromFile(LocalDir & "/radar/County_Short.gif", True)
         e.Graphics.DrawImage(img, 0, 0, Me.DisplayRectangle.Width, Me.DisplayRectangle.Height)
 
-        img = Image.FromFile(LocalDir & "\radar\highways_short.gif", True)
+        img = Image.FromFile(LocalDir & "/radar/Highways_Short.gif", True)
         e.Graphics.DrawImage(img, 0, 0, Me.DisplayRectangle.Width, Me.DisplayRectangle.Height)
 
-        img = Image.FromFile(LocalDir & "\radar\city_short.gif", True)
+        img = Image.FromFile(LocalDir & "/radar/City_Short.gif", True)
         e.Graphics.DrawImage(img, 0, 0, Me.DisplayRectangle.Width, Me.DisplayRectangle.Height)
 
         ' Warnings and legend use the same x as the radar frame, so all three stay in step.
-        img = Image.FromFile(LocalDir & "\radar\loop\Warnings" & x & ".gif", True)
+        img = Image.FromFile(LocalDir & "/radar/loop/Warnings" & x & ".gif", True)
         e.Graphics.DrawImage(img, 0, 0, Me.DisplayRectangle.Width, Me.DisplayRectangle.Height)
 
-        img = Image.FromFile(LocalDir & "\radar\loop\Legend" & x & ".gif", True)
+        img = Image.FromFile(LocalDir & "/radar/loop/Legend" & x & ".gif", True)
         e.Graphics.DrawImage(img, 0, 0, Me.DisplayRectangle.Width, Me.DisplayRectangle.Height)
         ' The timer starts only after the first paint, so the loop begins once the overlays have
         ' been drawn.
