@@ -160,8 +160,8 @@ Partial Class Settings
         '
         'StatesCountiesBindingSource
         '
-        Me.StatesCountiesBindingSource.DataMember = "StatesCounties"
         Me.StatesCountiesBindingSource.DataSource = Me.StatesBindingSource
+        Me.StatesCountiesBindingSource.DataMember = "StatesCounties"
         '
         'StatesBindingSource
         '
@@ -175,9 +175,6 @@ Partial Class Settings
         '
         'ComboBox4
         '
-        Me.ComboBox4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedItem", Me.StatesZonesBindingSource, "Zone", True))
-        Me.ComboBox4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.StatesZonesBindingSource, "ZoneNum", True))
-        Me.ComboBox4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.StatesZonesBindingSource, "Zone", True))
         Me.ComboBox4.DataSource = Me.StatesZonesBindingSource
         Me.ComboBox4.DisplayMember = "Zone"
         Me.ComboBox4.FormattingEnabled = True
@@ -189,8 +186,8 @@ Partial Class Settings
         '
         'StatesZonesBindingSource
         '
-        Me.StatesZonesBindingSource.DataMember = "StatesZones"
         Me.StatesZonesBindingSource.DataSource = Me.StatesBindingSource
+        Me.StatesZonesBindingSource.DataMember = "StatesZones"
         '
         'CheckBox2
         '
@@ -488,8 +485,8 @@ Partial Class Settings
         '
         'StatesCountiesBindingSource1
         '
-        Me.StatesCountiesBindingSource1.DataMember = "StatesCounties"
         Me.StatesCountiesBindingSource1.DataSource = Me.StatesBindingSource
+        Me.StatesCountiesBindingSource1.DataMember = "StatesCounties"
         '
         'TabPage2
         '

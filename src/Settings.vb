@@ -17,7 +17,7 @@ Public Class Settings
         'Update Counties
 
 
-        StatesCountiesBindingSource.EndEdit()
+        StatesCountiesBindingSource1.EndEdit()
         Me.CountiesTableAdapter.Update(Me.LocationsDataSet.Counties)
 
         ' Must follow both Update calls. Accepting first would mark the edits unchanged, and

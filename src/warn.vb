@@ -217,7 +217,12 @@ End Sub
 
 Private Sub BackgroundWorker2_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker2.DoWork
 
-While 1
+' Mono's controls fail when touched from this thread, so each step runs on the form's thread.
+While CBool(Invoke(New Func(Of Boolean)(AddressOf FollowPointer)))
+End While
+End Sub
+
+Private Function FollowPointer() As Boolean
 	' The 2x2 label is Magenta, the form's TransparencyKey, so the pixel under the cursor shows
 	' through. The loop ends once the cursor leaves the banner.
 	If My.Settings.Scroll_Location = "Bottom" And Cursor.Position.Y > Me.DesktopLocation.Y Then
@@ -234,10 +239,10 @@ While 1
 		SeeThru.Parent.Refresh()
 	Else
 		SeeThru.Visible = False
-		Exit Sub
+		Return False
 	End If
-End While
-End Sub
+	Return True
+End Function
 #End Region
 #Region "Delegates"
 Private scrollpos1 As Integer

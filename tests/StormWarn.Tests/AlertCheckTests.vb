@@ -11,28 +11,28 @@ Public Class AlertCheckTests
             CapAlert("Tornado Warning", Now.AddHours(1), "TORNADO WARNING FOR LAKE COUNTY", "18089"),
             CapAlert("Flood Warning", Now.AddHours(-1), "EXPIRED FLOOD WARNING FOR MARION COUNTY", "18097"),
             CapAlert("Hazardous Weather Outlook", Now.AddHours(1), "OUTLOOK FOR MARION COUNTY", "18097"))
-        Using banner As New warn()
-            banner.Show()
-            Pump(200)
-            Assert.Equal(Space(10) & "TORNADO WARNING FOR MARION COUNTY", banner.AlertTxt)
-            Assert.True(banner.Visible)
-            Assert.True(banner.Timer1.Enabled)
-            Assert.False(banner.Timer2.Enabled)
-        End Using
+        Dim banner As New warn()
+        banner.Show()
+        Pump(200)
+        Assert.Equal(Space(10) & "TORNADO WARNING FOR MARION COUNTY", banner.AlertTxt)
+        Assert.True(banner.Visible)
+        Assert.True(banner.Timer1.Enabled)
+        Assert.False(banner.Timer2.Enabled)
+        CloseBanner(banner)
     End Sub
 
     <Fact>
     Public Sub NoAlertLeavesTheBannerHiddenWithPollingOn()
         Dim dir As String = Fresh()
         WriteCap(dir, CapAlert("Tornado Warning", Now.AddHours(1), "TORNADO WARNING FOR LAKE COUNTY", "18089"))
-        Using banner As New warn()
-            banner.Show()
-            Pump(200)
-            Assert.Equal("", banner.AlertTxt)
-            Assert.False(banner.Visible)
-            Assert.False(banner.Timer1.Enabled)
-            Assert.True(banner.Timer2.Enabled)
-        End Using
+        Dim banner As New warn()
+        banner.Show()
+        Pump(200)
+        Assert.Equal("", banner.AlertTxt)
+        Assert.False(banner.Visible)
+        Assert.False(banner.Timer1.Enabled)
+        Assert.True(banner.Timer2.Enabled)
+        CloseBanner(banner)
     End Sub
 
     <Fact>

@@ -41,8 +41,29 @@ Public Module TestSupport
         Application.Run(context)
     End Sub
 
+    ' Stops the banner's timers, hides its tray icon and disposes it; otherwise the test host may not end under Mono.
+    Public Sub CloseBanner(ByVal banner As StormWarn.warn)
+        banner.Timer1.Enabled = False
+        banner.Timer2.Enabled = False
+        banner.StormWarn.Visible = False
+        banner.Dispose()
+    End Sub
+
     Public Function CallPrivate(ByVal target As Object, ByVal name As String, ByVal ParamArray args() As Object) As Object
         Return target.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(target, args)
+    End Function
+
+    Public Function CallPrivateField(ByVal target As Object, ByVal name As String) As Object
+        Return target.GetType().GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(target)
+    End Function
+
+    ' Puts a recording espeak-ng first on PATH; returns the file that receives what it is given to speak.
+    Public Function FakeEspeak(ByVal dir As String) As String
+        Dim script As String = Path.Combine(dir, "espeak-ng")
+        File.WriteAllText(script, "#!/bin/sh" & vbLf & "cat >> '" & dir & "/spoken.txt'" & vbLf)
+        Diagnostics.Process.Start("chmod", "+x " & script).WaitForExit()
+        Environment.SetEnvironmentVariable("PATH", dir & ":" & Environment.GetEnvironmentVariable("PATH"))
+        Return Path.Combine(dir, "spoken.txt")
     End Function
 
     Public Function Database(ByVal dir As String, ByVal sql As String) As Object

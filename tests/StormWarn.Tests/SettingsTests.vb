@@ -1,0 +1,58 @@
+Imports System.Data
+Imports StormWarn
+
+<Collection("forms")>
+Public Class SettingsTests
+
+    <Fact>
+    Public Sub OkSavesStateZoneOptionsAndTheLastEditedCountyAndEvent()
+        Dim dir As String = Fresh()
+        Using form As New Settings()
+            form.Show()
+            Assert.Equal("IN", form.ComboBox5.SelectedValue)
+            Assert.Equal("057", form.ComboBox4.SelectedValue)
+            form.ComboBox5.SelectedValue = "IL"
+            form.ComboBox4.SelectedValue = "014"
+            form.TabControl1.SelectedTab = form.TabPage3
+            form.TrackBar1.Value = 42
+            ' Edits in progress, as the grids leave them when OK is clicked.
+            form.StatesCountiesBindingSource1.Position = form.StatesCountiesBindingSource1.Find("County", "Cook")
+            Dim county As DataRowView = form.StatesCountiesBindingSource1.Current
+            county.BeginEdit()
+            county("Warn") = True
+            form.AlertEventsBindingSource.Position = form.AlertEventsBindingSource.Find("Event", "Hazardous Weather Outlook")
+            Dim alertEvent As DataRowView = form.AlertEventsBindingSource.Current
+            alertEvent.BeginEdit()
+            alertEvent("DisplayAlert") = True
+            form.Button1.PerformClick()
+        End Using
+        StormWarn.My.MySettings.Default.Reload()
+        Assert.Equal("IL", StormWarn.My.MySettings.Default.State)
+        Assert.Equal("17", StormWarn.My.MySettings.Default.StateNum)
+        Assert.Equal("014", StormWarn.My.MySettings.Default.ZoneNum)
+        Assert.Equal(42, StormWarn.My.MySettings.Default.ScrollSpeed)
+        Assert.Equal(1L, Database(dir, "SELECT COUNT(*) FROM WarningAreas WHERE County = 'Cook' AND FIPS = '17'"))
+        Assert.Equal(True, Database(dir, "SELECT DisplayAlert FROM AlertEvents WHERE Event = 'Hazardous Weather Outlook'"))
+    End Sub
+
+    <Fact>
+    Public Sub TestButtonScrollsTheTestSentenceAcrossTheBanner()
+        Dim dir As String = Fresh()
+        WriteCap(dir)
+        Dim banner As warn = StormWarn.My.MyProject.Forms.warn
+        banner.Show()
+        Pump(100)
+        Using form As New Settings()
+            form.Show()
+            form.TabControl1.SelectedTab = form.TabPage3
+            form.Button2.PerformClick()
+            Pump(100)
+        End Using
+        Assert.StartsWith("This is a test of the StormWarn text Scrolling feature.", banner.AlertSplit(0))
+        Assert.True(banner.Visible)
+        Assert.True(banner.Timer1.Enabled)
+        Assert.False(banner.Timer2.Enabled)
+        CloseBanner(banner)
+        StormWarn.My.MyProject.Forms.warn = Nothing
+    End Sub
+End Class
