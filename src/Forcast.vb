@@ -11,7 +11,9 @@ Public Class Forcast
         ' The download does not make the folder under Mono.
         My.Computer.FileSystem.CreateDirectory(LocalDir & "/alerts")
         ' Lowercases the whole URL, overwrites the saved copy, and waits at most 100000 ms.
-        My.Computer.Network.DownloadFile(LCase(My.Settings.ForecastURL & My.Settings.State & "/" & My.Settings.State & "z" & My.Settings.ZoneNum & ".txt"), LocalDir & "/alerts/forcast.TXT", "", "", False, 100000, True)
+        My.Computer.Network.DownloadFile(LCase(My.Settings.ForecastURL & My.Settings.State & "/" & My.Settings.State & "z" & My.Settings.ZoneNum & ".txt"), LocalDir & "/alerts/forcast.new", "", "", False, 100000, True)
+        ' Mono's download removes its file when it fails, so only a finished one replaces the saved copy.
+        My.Computer.FileSystem.MoveFile(LocalDir & "/alerts/forcast.new", LocalDir & "/alerts/forcast.TXT", True)
         fcast = My.Computer.FileSystem.ReadAllText(LocalDir & "/alerts/forcast.TXT")
         ' Uses the same font Paint draws with, so the text fits.
         Width = TextRenderer.MeasureText(fcast, f).Width + 10
