@@ -39,6 +39,9 @@ Public Class Settings
         Me.ZonesTableAdapter.Fill(Me.LocationsDataSet.Zones)
         Me.CountiesTableAdapter.Fill(Me.LocationsDataSet.Counties)
         Me.StatesTableAdapter.Fill(Me.LocationsDataSet.States)
+        ' Mono's grid binds its columns when its source is set, so it is set again now that the counties are there.
+        DataGridView2.DataSource = Nothing
+        DataGridView2.DataSource = StatesCountiesBindingSource1
 
         ' This must run after the Fill calls, since SelectedValue can only match items already in
         ' the bound list.

@@ -11,6 +11,7 @@ Public Class SettingsTests
             form.Show()
             Assert.Equal("IN", form.ComboBox5.SelectedValue)
             Assert.Equal("057", form.ComboBox4.SelectedValue)
+            Assert.Equal("Allen", form.DataGridView2.Rows(0).Cells(1).Value)
             form.ComboBox5.SelectedValue = "IL"
             form.ComboBox4.SelectedValue = "014"
             form.TabControl1.SelectedTab = form.TabPage3
