@@ -28,4 +28,4 @@ if [ -z "${DISPLAY:-}" ]; then
     export DISPLAY=":$number"
     sleep 2
 fi
-HOME="$scratch" MONO_IOMAP=all timeout 1800 dotnet test tests/StormWarn.Tests --no-build
+HOME="$scratch" MONO_IOMAP=all timeout 900 dotnet test tests/StormWarn.Tests --no-build

@@ -102,8 +102,12 @@ Public Class BannerTests
         StormWarn.My.MySettings.Default.Sound_Alarm = optionsOn
         StormWarn.My.MySettings.Default.SpeakWarnings = optionsOn
         WriteCap(dir, CapAlert("Tornado Warning", Now.AddHours(1), "TAKE COVER NOW", "18097"))
+        ' The alarm is played from beside the program that runs, here the test host.
+        Dim alarm As String = Path.Combine(StormWarn.My.MyProject.Application.Info.DirectoryPath, "EAS.Wav")
+        File.Copy(Path.Combine(Path.GetDirectoryName(GetType(warn).Assembly.Location), "EAS.Wav"), alarm, True)
         Dim banner As warn = StartBanner()
         Threading.Thread.Sleep(1000)
+        File.Delete(alarm)
         Assert.Equal(optionsOn, File.Exists(spoken) AndAlso File.ReadAllText(spoken).Contains("TAKE COVER NOW"))
         CloseBanner(banner)
     End Sub

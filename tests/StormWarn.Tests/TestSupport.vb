@@ -8,7 +8,7 @@ Public Module TestSupport
     Public Function Fresh() As String
         Dim dir As String = Path.Combine(Path.GetTempPath(), "stormwarn-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(dir)
-        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Locations.db"), Path.Combine(dir, "Locations.db"))
+        File.Copy(Path.Combine(Path.GetDirectoryName(GetType(StormWarn.warn).Assembly.Location), "Locations.db"), Path.Combine(dir, "Locations.db"))
         AppDomain.CurrentDomain.SetData("DataDirectory", dir)
         StormWarn.My.MySettings.Default.Reset()
         StormWarn.My.MySettings.Default.Sound_Alarm = False
