@@ -94,6 +94,8 @@ End If
 End Sub
 
 Private Sub tsExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsExit.Click
+  ' Removed from the tray first: under Mono the icon's finalizer fails once End has closed the display.
+  StormWarn.Visible = False
   Me.Close()
   End
 End Sub
