@@ -11,9 +11,7 @@ Public Class AlertCheckTests
             CapAlert("Tornado Warning", Now.AddHours(1), "TORNADO WARNING FOR LAKE COUNTY", "18089"),
             CapAlert("Flood Warning", Now.AddHours(-1), "EXPIRED FLOOD WARNING FOR MARION COUNTY", "18097"),
             CapAlert("Hazardous Weather Outlook", Now.AddHours(1), "OUTLOOK FOR MARION COUNTY", "18097"))
-        Dim banner As New warn()
-        banner.Show()
-        Pump(200)
+        Dim banner As warn = StartBanner()
         Assert.Equal(Space(10) & "TORNADO WARNING FOR MARION COUNTY", banner.AlertTxt)
         Assert.True(banner.Visible)
         Assert.True(banner.Timer1.Enabled)
@@ -25,9 +23,7 @@ Public Class AlertCheckTests
     Public Sub NoAlertLeavesTheBannerHiddenWithPollingOn()
         Dim dir As String = Fresh()
         WriteCap(dir, CapAlert("Tornado Warning", Now.AddHours(1), "TORNADO WARNING FOR LAKE COUNTY", "18089"))
-        Dim banner As New warn()
-        banner.Show()
-        Pump(200)
+        Dim banner As warn = StartBanner()
         Assert.Equal("", banner.AlertTxt)
         Assert.False(banner.Visible)
         Assert.False(banner.Timer1.Enabled)

@@ -7,13 +7,6 @@ Public Class BannerTests
 
     Private Const RunKey As String = "HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Run"
 
-    Private Shared Function StartBanner() As warn
-        Dim banner As New warn()
-        banner.Show()
-        Pump(200)
-        Return banner
-    End Function
-
     <Theory>
     <InlineData("Top", True)>
     <InlineData("Bottom", False)>

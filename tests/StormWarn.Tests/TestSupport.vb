@@ -41,6 +41,14 @@ Public Module TestSupport
         Application.Run(context)
     End Sub
 
+    ' Shows a new banner and runs the message loop until its first alert check is done.
+    Public Function StartBanner() As StormWarn.warn
+        Dim banner As New StormWarn.warn()
+        banner.Show()
+        Pump(200)
+        Return banner
+    End Function
+
     ' Stops the banner's timers, hides its tray icon and disposes it; otherwise the test host may not end under Mono.
     Public Sub CloseBanner(ByVal banner As StormWarn.warn)
         banner.Timer1.Enabled = False
