@@ -44,7 +44,7 @@ Public Class ForecastRadarTests
     End Sub
 
     <Fact>
-    Public Sub ForecastShowsTheZoneTextSizedToItAndTheLastSavedOneWhenTheDownloadFails()
+    Public Sub ForecastShowsTheZoneTextSizedToItTheLastSavedOneWhenTheDownloadFailsAndAnEmptyWindowWhenNoneWasSaved()
         Dim dir As String = Fresh()
         Dim forecast As String = "MARION-" & vbCrLf & ".TODAY...SHOWERS AND THUNDERSTORMS. HIGHS IN THE MID 50S."
         Directory.CreateDirectory(Path.Combine(dir, "in"))
@@ -59,6 +59,13 @@ Public Class ForecastRadarTests
         Using window As New Forcast()
             window.Show()
             Assert.Equal(forecast, CallPrivateField(window, "fcast"))
+        End Using
+        File.Delete(StormWarn.My.MyProject.Computer.FileSystem.SpecialDirectories.CurrentUserApplicationData & "/alerts/forcast.TXT")
+        Using window As New Forcast()
+            window.Show()
+            Pump(300)
+            Assert.True(window.Visible)
+            Assert.Null(CallPrivateField(window, "fcast"))
         End Using
     End Sub
 
