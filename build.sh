@@ -4,7 +4,7 @@ set -euo pipefail
 cd "$(dirname "$0")"
 
 missing=""
-for package in mono-complete sqlite3 xvfb trayer espeak-ng xdotool imagemagick; do
+for package in mono-complete sqlite3 xvfb trayer espeak-ng xdotool imagemagick xdg-utils; do
     dpkg -s "$package" >/dev/null 2>&1 || missing="$missing $package"
 done
 if [ -n "$missing" ]; then

@@ -66,7 +66,12 @@ Public Class Settings
     End Sub
 
     Public Sub VisitLink(ByVal LinkText As String)
-        System.Diagnostics.Process.Start(LinkText)
+        ' Mono's own shell-execute fails for every address, so under Mono the system's URL handler gets it.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then
+            System.Diagnostics.Process.Start("xdg-open", LinkText)
+        Else
+            System.Diagnostics.Process.Start(LinkText)
+        End If
     End Sub
 
     Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
