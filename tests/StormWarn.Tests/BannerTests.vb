@@ -91,7 +91,7 @@ Public Class BannerTests
     <InlineData(False)>
     Public Sub AnAlertIsSpokenAfterTheAlarmOnlyWhenTheOptionsAreOn(ByVal optionsOn As Boolean)
         Dim dir As String = Fresh()
-        Dim spoken As String = FakeEspeak(dir)
+        Dim spoken As String = FakeProgram(dir, "espeak-ng", "cat")
         StormWarn.My.MySettings.Default.Sound_Alarm = optionsOn
         StormWarn.My.MySettings.Default.SpeakWarnings = optionsOn
         WriteCap(dir, CapAlert("Tornado Warning", Now.AddHours(1), "TAKE COVER NOW", "18097"))

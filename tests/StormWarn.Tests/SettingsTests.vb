@@ -56,4 +56,39 @@ Public Class SettingsTests
         CloseBanner(banner)
         StormWarn.My.MyProject.Forms.warn = Nothing
     End Sub
+
+    <Fact>
+    Public Sub AboutLinkHandsItsAddressToTheUrlHandlerAndShowsTheMessageWhenThereIsNone()
+        Dim dir As String = Fresh()
+        Dim opened As String = FakeProgram(dir, "xdg-open", "echo ""$1""")
+        Using form As New Settings(), closer As New Timer With {.Interval = 200}
+            ' Reads the text of any message box from Mono's message box form, and closes it.
+            Dim message As String = Nothing
+            AddHandler closer.Tick, Sub()
+                                        For Each shown As Form In Application.OpenForms
+                                            If shown IsNot form Then
+                                                message = CallPrivateField(shown, "msgbox_text")
+                                                shown.Close()
+                                                Exit For
+                                            End If
+                                        Next
+                                    End Sub
+            closer.Start()
+            form.Show()
+            CallPrivate(form.LinkLabel2, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(form.LinkLabel2.Links(0)))
+            For wait As Integer = 1 To 50
+                If File.Exists(opened) Then Exit For
+                Threading.Thread.Sleep(100)
+            Next
+            Assert.Null(message)
+            Assert.Equal("http://home.example/stormwarn/stormwarn.aspx", File.ReadAllText(opened).Trim())
+            Assert.True(form.LinkLabel2.LinkVisited)
+            Dim searched As String = Environment.GetEnvironmentVariable("PATH")
+            Environment.SetEnvironmentVariable("PATH", "/nonexistent")
+            CallPrivate(form.LinkLabel1, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(form.LinkLabel1.Links(0)))
+            Environment.SetEnvironmentVariable("PATH", searched)
+            Assert.Equal("Unable to open link that was clicked.", message)
+            Assert.False(form.LinkLabel1.LinkVisited)
+        End Using
+    End Sub
 End Class

@@ -65,13 +65,14 @@ Public Module TestSupport
         Return target.GetType().GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(target)
     End Function
 
-    ' Puts a recording espeak-ng first on PATH; returns the file that receives what it is given to speak.
-    Public Function FakeEspeak(ByVal dir As String) As String
-        Dim script As String = Path.Combine(dir, "espeak-ng")
-        File.WriteAllText(script, "#!/bin/sh" & vbLf & "cat >> '" & dir & "/spoken.txt'" & vbLf)
+    ' Puts a program named name first on PATH that runs the shell command given, recording into dir/recorded.txt
+    ' what it is handed; returns that file.
+    Public Function FakeProgram(ByVal dir As String, ByVal name As String, ByVal command As String) As String
+        Dim script As String = Path.Combine(dir, name)
+        File.WriteAllText(script, "#!/bin/sh" & vbLf & command & " >> '" & dir & "/recorded.txt'" & vbLf)
         Diagnostics.Process.Start("chmod", "+x " & script).WaitForExit()
         Environment.SetEnvironmentVariable("PATH", dir & ":" & Environment.GetEnvironmentVariable("PATH"))
-        Return Path.Combine(dir, "spoken.txt")
+        Return Path.Combine(dir, "recorded.txt")
     End Function
 
     Public Function Database(ByVal dir As String, ByVal sql As String) As Object
