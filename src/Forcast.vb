@@ -17,8 +17,9 @@ Public Class Forcast
         fcast = My.Computer.FileSystem.ReadAllText(LocalDir & "/alerts/forcast.TXT")
         ' Uses the same font Paint draws with, so the text fits.
         Width = TextRenderer.MeasureText(fcast, f).Width + 10
-        ' Windows keeps a window at its minimum size; Mono fails drawing one of height 0 (no forecast ever saved).
-        Height = Math.Max(TextRenderer.MeasureText(fcast, f).Height, SystemInformation.MinWindowTrackSize.Height)
+        ' The title bar and border are added to the text height. Windows keeps a window at its minimum size;
+        ' Mono fails drawing one of height 0 (no forecast ever saved).
+        Height = Math.Max(TextRenderer.MeasureText(fcast, f).Height + Height - ClientSize.Height, SystemInformation.MinWindowTrackSize.Height)
     End Sub
 
     Private Sub Form1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint

@@ -54,6 +54,7 @@ Public Class ForecastRadarTests
             window.Show()
             Assert.Equal(forecast, CallPrivateField(window, "fcast"))
             Assert.Equal(TextRenderer.MeasureText(forecast, CallPrivateField(window, "f")).Width + 10, window.Width)
+            Assert.Equal(TextRenderer.MeasureText(forecast, CallPrivateField(window, "f")).Height, window.ClientSize.Height)
         End Using
         File.Delete(Path.Combine(dir, "in", "inz057.txt"))
         Using window As New Forcast()
