@@ -110,13 +110,15 @@ Public Class BannerTests
         Dim dir As String = Fresh()
         WriteCap(dir, CapAlert("Tornado Warning", Now.AddHours(1), "TORNADO WARNING FOR MARION COUNTY", "18097"))
         StormWarn.My.MySettings.Default.ScrollSpeed = 100
+        StormWarn.My.MySettings.Default.Scroll_Location = "Bottom"
         Dim banner As warn = StartBanner()
         Cursor.Position = New Point(200, banner.Top + 10)
         CallPrivate(banner, "Warn_MouseEnter", banner, EventArgs.Empty)
         Pump(300)
         Assert.True(banner.SeeThru.Visible)
         Assert.Equal(199, banner.SeeThru.Left)
-        Cursor.Position = New Point(200, banner.Top + banner.Height + 200)
+        Assert.Equal(9, banner.SeeThru.Top)
+        Cursor.Position = New Point(200, banner.Top - 200)
         Pump(300)
         Assert.False(banner.BackgroundWorker2.IsBusy)
         Assert.False(banner.SeeThru.Visible)
