@@ -116,14 +116,16 @@ getWarnings()
 End Sub
 #Region "CAP Processing"
 Sub DownloadAlerts()
-' A failed download is ignored. After Reset there is no "area" table, so no alerts are found.
+' A failed download is ignored, and the alerts last read are checked again.
 On Error Resume Next
+Dim lastRead As DataSet = dataSet1.Copy()
 If dataSet1.IsInitialized Then
    dataSet1.Reset()
 End If
 ' Adds TLS 1.2 without dropping protocols already enabled.
 System.Net.ServicePointManager.SecurityProtocol = System.Net.ServicePointManager.SecurityProtocol Or System.Net.SecurityProtocolType.Tls12
 dataSet1.ReadXml(My.Settings.AlertsURL & My.Settings.State & ".cap")
+If Err.Number <> 0 Then dataSet1 = lastRead
 End Sub
 Sub CheckForActiveAlerts()
 Dim area As System.Data.DataRow

@@ -60,6 +60,10 @@ Public Class BannerTests
         CallPrivate(banner, "Timer2_Tick", banner, EventArgs.Empty)
         Assert.Equal(60000, banner.Timer2.Interval)
         Assert.Equal(Space(10) & "SECOND WARNING", banner.AlertTxt)
+        ' A failed download keeps the active warning.
+        File.Delete(Path.Combine(dir, "IN.cap"))
+        CallPrivate(banner, "Timer2_Tick", banner, EventArgs.Empty)
+        Assert.Equal(Space(10) & "SECOND WARNING", banner.AlertTxt)
         WriteCap(dir)
         CallPrivate(banner, "Timer2_Tick", banner, EventArgs.Empty)
         CallPrivate(banner, "Timer2_Tick", banner, EventArgs.Empty)
