@@ -139,8 +139,9 @@ On Error GoTo ErrLab
 TextTmp = AlertTxt
 'This is reset to force the LenSplit Function to reloop.
 AlertTxt = ""
-' Gives Paint a one-element array while the text is rebuilt.
+' Gives Paint a one-element array, from its first chunk, while the text is rebuilt.
 AlertSplit = LenSplit(AlertTxt, 100)
+l = 0
 If LocationsDataSet1.Tables.Contains("WarningAreas") = True Then
 	LocationsDataSet1.Tables("WarningAreas").Clear()
 	WarningAreasTableAdapter.Fill(LocationsDataSet1.WarningAreas)

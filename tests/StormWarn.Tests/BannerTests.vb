@@ -75,8 +75,17 @@ Public Class BannerTests
     <Fact>
     Public Sub DismissedTextStaysHiddenOnRefreshAndNewTextIsShown()
         Dim dir As String = Fresh()
-        WriteCap(dir, CapAlert("Tornado Warning", Now.AddHours(1), "FIRST WARNING", "18097"))
+        WriteCap(dir, CapAlert("Tornado Warning", Now.AddHours(1), New String("W"c, 150), "18097"))
         Dim banner As warn = StartBanner()
+        ' Refreshed while on the second chunk, a one-chunk text paints from its first.
+        Using canvas As New Bitmap(banner.Width, banner.Height), g As Graphics = Graphics.FromImage(canvas)
+            While CallPrivateField(banner, "l") = 0
+                CallPrivate(banner, "warn_Paint", banner, New PaintEventArgs(g, banner.ClientRectangle))
+            End While
+            WriteCap(dir, CapAlert("Tornado Warning", Now.AddHours(1), "FIRST WARNING", "18097"))
+            banner.tsRefresh.PerformClick()
+            CallPrivate(banner, "warn_Paint", banner, New PaintEventArgs(g, banner.ClientRectangle))
+        End Using
         banner.DismissCurrentWarningToolStripMenuItem.PerformClick()
         Assert.True(banner.DismissCurrentWarningToolStripMenuItem.Checked)
         banner.tsRefresh.PerformClick()
