@@ -153,13 +153,13 @@ For Each myrow In warningtable.Rows
 	  areas = dataSet1.Tables("area").Select("geocode = " & myrow("FIPS") & myrow("countynum"))
 
       For Each area In areas
-         ' Any error from here on, such as no matching info row or an event missing from
-         ' AlertEvents at rows(0), jumps to ErrLab. The text gathered so far is kept.
+         ' An event missing from AlertEvents is not shown. Any error from here on, such as no
+         ' matching info row, jumps to ErrLab. The text gathered so far is kept.
          alert = dataSet1.Tables("info").Select("info_Id = " & area("info_Id"))(0)
          If CDate(alert("expires")) > Now Then
 			AlertEventsTableAdapter.Fill(LocationsDataSet1.AlertEvents)
             Dim rows() As DataRow = LocationsDataSet1.Tables("AlertEvents").Select("[Event] = '" & alert("event") & "'")
-            If rows(0)("DisplayAlert") = True Then
+            If rows.Length > 0 AndAlso rows(0)("DisplayAlert") = True Then
                AlertTxt = AlertTxt & Space(10) & alert("description")
             End If
          End If

@@ -7,6 +7,7 @@ Public Class AlertCheckTests
     Public Sub AlertCheckShowsOnlyCurrentDisplayedAlertsOfMonitoredCounties()
         Dim dir As String = Fresh()
         WriteCap(dir,
+            CapAlert("Event Not In The Table", Now.AddHours(1), "UNLISTED EVENT FOR MARION COUNTY", "18097"),
             CapAlert("Tornado Warning", Now.AddHours(1), "TORNADO WARNING FOR MARION COUNTY", "18097"),
             CapAlert("Tornado Warning", Now.AddHours(1), "TORNADO WARNING FOR LAKE COUNTY", "18089"),
             CapAlert("Flood Warning", Now.AddHours(-1), "EXPIRED FLOOD WARNING FOR MARION COUNTY", "18097"),
