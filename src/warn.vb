@@ -276,6 +276,7 @@ If scrollpos1 < -e.Graphics.MeasureString(AlertSplit(l), stringFont).Width Then
 		l = 0
 	End If
 End If
+stringFont.Dispose()
 End Sub
 #End Region
 End Class
