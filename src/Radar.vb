@@ -24,7 +24,10 @@ Public Class Radar
         ' Wrapping to UBound-12 keeps playback inside the 13 frame numbers that DownloadImages
         ' saved.
         If x > UBound(files) Then x = UBound(files) - 12
+        Dim shown As Image = Panel1.BackgroundImage
         Panel1.BackgroundImage = Image.FromFile(LocalDir & "/radar/loop/radar" & x & ".gif", True)
+        ' The frame shown before is released, so its file is not held open.
+        If shown IsNot Nothing AndAlso shown IsNot Panel1.BackgroundImage Then shown.Dispose()
     End Sub
 
     Private Sub PictureBox1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseMove

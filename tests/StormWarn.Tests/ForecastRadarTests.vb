@@ -105,7 +105,10 @@ Public Class ForecastRadarTests
             window.GetType().GetField("x", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(window, 15)
             CallPrivate(window, "Timer1_Tick", window, EventArgs.Empty)
             Assert.Equal(3, CallPrivateField(window, "x"))
-            Assert.NotNull(window.Panel1.BackgroundImage)
+            Dim shown As Image = window.Panel1.BackgroundImage
+            CallPrivate(window, "Timer1_Tick", window, EventArgs.Empty)
+            ' The frame shown before is released.
+            Assert.Throws(Of ArgumentException)(Function() shown.Width)
             window.Timer1.Enabled = False
         End Using
     End Sub
