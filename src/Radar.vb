@@ -46,19 +46,24 @@ Public Class Radar
         On Error Resume Next
         Dim img As Image = Image.FromFile(LocalDir & "/radar/County_Short.gif", True)
         e.Graphics.DrawImage(img, 0, 0, Me.DisplayRectangle.Width, Me.DisplayRectangle.Height)
+        img.Dispose()
 
         img = Image.FromFile(LocalDir & "/radar/Highways_Short.gif", True)
         e.Graphics.DrawImage(img, 0, 0, Me.DisplayRectangle.Width, Me.DisplayRectangle.Height)
+        img.Dispose()
 
         img = Image.FromFile(LocalDir & "/radar/City_Short.gif", True)
         e.Graphics.DrawImage(img, 0, 0, Me.DisplayRectangle.Width, Me.DisplayRectangle.Height)
+        img.Dispose()
 
         ' Warnings and legend use the same x as the radar frame, so all three stay in step.
         img = Image.FromFile(LocalDir & "/radar/loop/Warnings" & x & ".gif", True)
         e.Graphics.DrawImage(img, 0, 0, Me.DisplayRectangle.Width, Me.DisplayRectangle.Height)
+        img.Dispose()
 
         img = Image.FromFile(LocalDir & "/radar/loop/Legend" & x & ".gif", True)
         e.Graphics.DrawImage(img, 0, 0, Me.DisplayRectangle.Width, Me.DisplayRectangle.Height)
+        img.Dispose()
         ' The timer starts only after the first paint, so the loop begins once the overlays have
         ' been drawn.
         Timer1.Enabled = True
