@@ -26,4 +26,8 @@ Public Class Forcast
         On Error Resume Next
         e.Graphics.DrawString(fcast, f, Brushes.Black, 0, 0)
     End Sub
+
+    Private Sub Form1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        f.Dispose()
+    End Sub
 End Class
