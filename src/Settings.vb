@@ -85,6 +85,8 @@ Public Class Settings
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         warn.AlertSplit = warn.LenSplit("This is a test of the StormWarn text Scrolling feature.  Please adjust your scroll settings now.....This is a test of the StormWarn text Scrolling feature.  Please adjust your scroll settings now.....This is a test of the StormWarn text Scrolling feature.  Please adjust your scroll settings now.....This is a test of the StormWarn text Scrolling feature.  Please adjust your scroll settings now.....This is a test of the StormWarn text Scrolling feature.  Please adjust your scroll settings now.", 100)
+        ' The test sentence scrolls from its first chunk.
+        warn.l = 0
         If My.Settings.Sound_Alarm = True Then
             ' WaitToComplete blocks the form until the sound ends, so speech starts only after it.
             My.Computer.Audio.Play(My.Application.Info.DirectoryPath & "\EAS.Wav", AudioPlayMode.WaitToComplete)

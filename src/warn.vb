@@ -1,7 +1,7 @@
 Public Class warn
 
 Private ScrollPass As Integer = 0
-Dim l As Integer = 0
+Friend l As Integer = 0
 Public AlertTxt As String
 Public AlertSplit() As String
 Dim ActiveBox As TextBox

@@ -1,4 +1,5 @@
 Imports System.Data
+Imports System.Drawing
 Imports StormWarn
 
 <Collection("forms")>
@@ -39,15 +40,22 @@ Public Class SettingsTests
     <Fact>
     Public Sub TestButtonScrollsTheTestSentenceAcrossTheBanner()
         Dim dir As String = Fresh()
-        WriteCap(dir)
+        WriteCap(dir, CapAlert("Tornado Warning", Now.AddHours(1), New String("W"c, 700), "18097"))
         Dim banner As warn = StormWarn.My.MyProject.Forms.warn
         banner.Show()
         Pump(100)
-        Using form As New Settings()
-            form.Show()
-            form.TabControl1.SelectedTab = form.TabPage3
-            form.Button2.PerformClick()
-            Pump(100)
+        ' The alert is on its seventh chunk, past the test sentence's last.
+        Using canvas As New Bitmap(banner.Width, banner.Height), g As Graphics = Graphics.FromImage(canvas)
+            While banner.l < 6
+                CallPrivate(banner, "warn_Paint", banner, New PaintEventArgs(g, banner.ClientRectangle))
+            End While
+            Using form As New Settings()
+                form.Show()
+                form.TabControl1.SelectedTab = form.TabPage3
+                form.Button2.PerformClick()
+                CallPrivate(banner, "warn_Paint", banner, New PaintEventArgs(g, banner.ClientRectangle))
+                Pump(100)
+            End Using
         End Using
         Assert.StartsWith("This is a test of the StormWarn text Scrolling feature.", banner.AlertSplit(0))
         Assert.True(banner.Visible)
