@@ -38,7 +38,7 @@ Public Class BannerTests
         Using canvas As New Bitmap(banner.Width, banner.Height), g As Graphics = Graphics.FromImage(canvas)
             Dim paints As Integer = 0
             While banner.Timer1.Enabled And paints < 20000
-                chunks.Add(CallPrivateField(banner, "l"))
+                chunks.Add(banner.l)
                 CallPrivate(banner, "warn_Paint", banner, New PaintEventArgs(g, banner.ClientRectangle))
                 paints += 1
             End While
@@ -79,7 +79,7 @@ Public Class BannerTests
         Dim banner As warn = StartBanner()
         ' Refreshed while on the second chunk, a one-chunk text paints from its first.
         Using canvas As New Bitmap(banner.Width, banner.Height), g As Graphics = Graphics.FromImage(canvas)
-            While CallPrivateField(banner, "l") = 0
+            While banner.l = 0
                 CallPrivate(banner, "warn_Paint", banner, New PaintEventArgs(g, banner.ClientRectangle))
             End While
             WriteCap(dir, CapAlert("Tornado Warning", Now.AddHours(1), "FIRST WARNING", "18097"))
