@@ -5,7 +5,7 @@ Public Class Forcast
     FontStyle.Regular, GraphicsUnit.Point)
     Dim fcast As String
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Forcast_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Errors are skipped, so a failed download leaves any earlier saved forecast to be shown.
         On Error Resume Next
         ' The download does not make the folder under Mono.
@@ -22,12 +22,12 @@ Public Class Forcast
         Height = Math.Max(TextRenderer.MeasureText(fcast, f).Height + Height - ClientSize.Height, SystemInformation.MinWindowTrackSize.Height)
     End Sub
 
-    Private Sub Form1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
+    Private Sub Forcast_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
         On Error Resume Next
         e.Graphics.DrawString(fcast, f, Brushes.Black, 0, 0)
     End Sub
 
-    Private Sub Form1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+    Private Sub Forcast_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         f.Dispose()
     End Sub
 End Class
