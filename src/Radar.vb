@@ -41,7 +41,7 @@ Public Class Radar
 
     End Sub
 
-    Private Sub PictureBox1_Paint1(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBox1.Paint
+    Private Sub PictureBox1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBox1.Paint
 
         On Error Resume Next
         Dim img As Image = Image.FromFile(LocalDir & "/radar/County_Short.gif", True)

@@ -12,7 +12,7 @@ Dim myvoice As SpeechLib.SpVoice = New SpeechLib.SpVoiceClass()
 Dim dataSet1 As New DataSet()
 
 
-Private Sub Alert_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+Private Sub warn_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 Me.WarningAreasTableAdapter.Fill(Me.LocationsDataSet1.WarningAreas)
 Me.AlertEventsTableAdapter.Fill(Me.LocationsDataSet1.AlertEvents)
 Me.WarningAreasTableAdapter.Fill(Me.LocationsDataSet1.WarningAreas)
