@@ -72,40 +72,39 @@ Public Class Radar
     Sub DownloadImages()
         On Error Resume Next
 
-        Dim LocalDir = My.Computer.FileSystem.SpecialDirectories.CurrentUserApplicationData
         Dim client As New WebClient
 
-        Dim [short] As String
+        Dim radarSite As String
         If Dir(LocalDir & "\radar", vbDirectory) = "" Then MkDir(LocalDir & "\radar")
         If Dir(LocalDir & "\radar\loop", vbDirectory) = "" Then MkDir(LocalDir & "\radar\loop")
         ' Old loop frames are deleted so frames from an earlier site or run are not mixed in.
         Kill(LocalDir & "\radar\loop\*.*")
 
-        [short] = Microsoft.VisualBasic.Strings.Right(My.Settings.RadarLoc, 3)
+        radarSite = Microsoft.VisualBasic.Strings.Right(My.Settings.RadarLoc, 3)
 
-        client.DownloadFile(My.Settings.RadarURL & "Overlays/Topo/Short/" & Microsoft.VisualBasic.Strings.Right(My.Settings.RadarLoc, 3) & "_Topo_Short.jpg", LocalDir & "\radar\Topo_Short.jpg")
+        client.DownloadFile(My.Settings.RadarURL & "Overlays/Topo/Short/" & radarSite & "_Topo_Short.jpg", LocalDir & "\radar\Topo_Short.jpg")
         PleaseWait.ProgressBar1.Value = 1
 
-        client.DownloadFile(My.Settings.RadarURL & "Overlays/County/Short/" & Microsoft.VisualBasic.Strings.Right(My.Settings.RadarLoc, 3) & "_County_Short.gif", LocalDir & "\radar\County_Short.gif")
+        client.DownloadFile(My.Settings.RadarURL & "Overlays/County/Short/" & radarSite & "_County_Short.gif", LocalDir & "\radar\County_Short.gif")
         PleaseWait.ProgressBar1.Value = 2
 
-        client.DownloadFile(My.Settings.RadarURL & "Overlays/Highways/Short/" & Microsoft.VisualBasic.Strings.Right(My.Settings.RadarLoc, 3) & "_Highways_Short.gif", LocalDir & "\radar\Highways_Short.gif")
+        client.DownloadFile(My.Settings.RadarURL & "Overlays/Highways/Short/" & radarSite & "_Highways_Short.gif", LocalDir & "\radar\Highways_Short.gif")
         PleaseWait.ProgressBar1.Value = 3
 
-        client.DownloadFile(My.Settings.RadarURL & "Overlays/Cities/Short/" & Microsoft.VisualBasic.Strings.Right(My.Settings.RadarLoc, 3) & "_City_Short.gif", LocalDir & "\radar\City_Short.gif")
+        client.DownloadFile(My.Settings.RadarURL & "Overlays/Cities/Short/" & radarSite & "_City_Short.gif", LocalDir & "\radar\City_Short.gif")
         PleaseWait.ProgressBar1.Value = 4
 
-        client.DownloadFile(My.Settings.RadarURL & "RadarImg/NCR/" & Microsoft.VisualBasic.Strings.Right(My.Settings.RadarLoc, 3) & "_NCR_0.gif", LocalDir & "\radar\NCR_0.gif")
+        client.DownloadFile(My.Settings.RadarURL & "RadarImg/NCR/" & radarSite & "_NCR_0.gif", LocalDir & "\radar\NCR_0.gif")
         PleaseWait.ProgressBar1.Value = 5
 
-        client.DownloadFile(My.Settings.RadarURL & "Warnings/Short/" & Microsoft.VisualBasic.Strings.Right(My.Settings.RadarLoc, 3) & "_Warnings_0.gif", LocalDir & "\radar\Warnings_0.gif")
+        client.DownloadFile(My.Settings.RadarURL & "Warnings/Short/" & radarSite & "_Warnings_0.gif", LocalDir & "\radar\Warnings_0.gif")
         PleaseWait.ProgressBar1.Value = 6
 
-        client.DownloadFile(My.Settings.RadarURL & "Legend/NCR/" & Microsoft.VisualBasic.Strings.Right(My.Settings.RadarLoc, 3) & "_NCR_Legend_0.gif", LocalDir & "\radar\NCR_Legend_0.gif")
+        client.DownloadFile(My.Settings.RadarURL & "Legend/NCR/" & radarSite & "_NCR_Legend_0.gif", LocalDir & "\radar\NCR_Legend_0.gif")
         PleaseWait.ProgressBar1.Value = 7
         ' Element 0 holds the page text before the first link, so each later element starts with
         ' one listed file.
-        files = Split(client.DownloadString(My.Settings.RadarURL & "RadarImg/NCR/" & Microsoft.VisualBasic.Strings.Right(My.Settings.RadarLoc, 3) & "/"), "<LI><A HREF=")
+        files = Split(client.DownloadString(My.Settings.RadarURL & "RadarImg/NCR/" & radarSite & "/"), "<LI><A HREF=")
 
         PleaseWait.ProgressBar1.Value = 8
 
@@ -115,12 +114,12 @@ Public Class Radar
             ' Drops the first character after HREF= and keeps the next 25 characters as the file
             ' name. Its first 18 characters also name the matching warnings and legend images.
             files(x) = Mid(files(x), 2, 25)
-            client.DownloadFile(My.Settings.RadarURL & "RadarImg/NCR/" & Microsoft.VisualBasic.Strings.Right(My.Settings.RadarLoc, 3) & "/" & files(x), LocalDir & "\radar\loop\radar" & x & ".gif")
+            client.DownloadFile(My.Settings.RadarURL & "RadarImg/NCR/" & radarSite & "/" & files(x), LocalDir & "\radar\loop\radar" & x & ".gif")
             ' Progress runs 8 fixed steps plus 3 per frame, so 8 + 13 × 3 = 47.
             PleaseWait.ProgressBar1.Value = PleaseWait.ProgressBar1.Value + 1
-            client.DownloadFile(My.Settings.RadarURL & "Warnings/Short/" & Microsoft.VisualBasic.Strings.Right(My.Settings.RadarLoc, 3) & "/" & Microsoft.VisualBasic.Strings.Left(files(x), 18) & "Short_Warnings.gif", LocalDir & "\radar\loop\Warnings" & x & ".gif")
+            client.DownloadFile(My.Settings.RadarURL & "Warnings/Short/" & radarSite & "/" & Microsoft.VisualBasic.Strings.Left(files(x), 18) & "Short_Warnings.gif", LocalDir & "\radar\loop\Warnings" & x & ".gif")
             PleaseWait.ProgressBar1.Value = PleaseWait.ProgressBar1.Value + 1
-            client.DownloadFile(My.Settings.RadarURL & "Legend/NCR/" & Microsoft.VisualBasic.Strings.Right(My.Settings.RadarLoc, 3) & "/" & Microsoft.VisualBasic.Strings.Left(files(x), 18) & "NCR_Legend.gif", LocalDir & "\radar\loop\Legend" & x & ".gif")
+            client.DownloadFile(My.Settings.RadarURL & "Legend/NCR/" & radarSite & "/" & Microsoft.VisualBasic.Strings.Left(files(x), 18) & "NCR_Legend.gif", LocalDir & "\radar\loop\Legend" & x & ".gif")
             PleaseWait.ProgressBar1.Value = PleaseWait.ProgressBar1.Value + 1
         Next
         ' Leaves x on the first downloaded frame, since the loop above used x as its counter.
