@@ -15,7 +15,6 @@ Dim dataSet1 As New DataSet()
 Private Sub warn_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 Me.WarningAreasTableAdapter.Fill(Me.LocationsDataSet1.WarningAreas)
 Me.AlertEventsTableAdapter.Fill(Me.LocationsDataSet1.AlertEvents)
-Me.WarningAreasTableAdapter.Fill(Me.LocationsDataSet1.WarningAreas)
 'Force the start with windows entry set in the Settings form into the registry.
 'If StartWithWindows is true then add StormWarn to the registry otherwise remove it.
 If My.Settings.StartWithWindows = True Then
